@@ -24,7 +24,7 @@ Public Class form_puzzle
     Private Sub form_puzzle_Load(sender As Object, e As EventArgs) Handles Me.Load
         js = New cJigsaw(picBack)
 
-        files = IO.Directory.GetFileSystemEntries(Application.StartupPath & "\aksara", "*.jpg")
+        files = IO.Directory.GetFileSystemEntries(IO.Path.Combine(Application.StartupPath, "aksara"), "*.jpg")
         score = 0
         newTry()
     End Sub
