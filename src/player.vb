@@ -67,9 +67,9 @@ Public Class player
     End Property
     Sub Tambah()
         Dim daftar = Split(IO.File.ReadAllText("jumlahplayer.txt"), vbNewLine)
-        ' A file with no line break splits into one element, so the name is written without a
+        ' An empty list splits into one empty element; only then is the name written without a
         ' leading line break.
-        If daftar.Count = 1 Then
+        If daftar.Count = 1 And daftar(0) = "" Then
             IO.File.AppendAllText("jumlahplayer.txt", Player)
         Else
             IO.File.AppendAllText("jumlahplayer.txt", vbNewLine & Player)
