@@ -75,14 +75,18 @@ Public Class player
             IO.File.AppendAllText("jumlahplayer.txt", vbNewLine & Player)
         End If
         xNamaTxt = xNama & ".txt"
-        ' Each StreamWriter creates its file empty, or empties one that already exists.
+        ' Each StreamWriter creates its file empty, or empties one that already exists, and is closed
+        ' so that the player's lessons and scores can be written to it.
         Dim damai As New IO.StreamWriter(xNamaTxt)
+        damai.Close()
 
         xSkorTxt = xNama & "skor.txt"
         Dim dame As New IO.StreamWriter(xSkorTxt)
+        dame.Close()
 
         xSkorPuzzleTxt = xNama & "puzzleskor.txt"
         Dim damen As New IO.StreamWriter(xSkorPuzzleTxt)
+        damen.Close()
 
     End Sub
     Sub nama()
