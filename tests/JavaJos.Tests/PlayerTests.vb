@@ -20,7 +20,7 @@ Public Class PlayerTests
     <Fact>
     Public Sub NewPlayersGetTheirFilesBecomeCurrentAndEachGetsALine()
         AddThroughNewName("Ani")
-        Assert.Equal({True, True, True}, PlayerFiles("Ani"))
+        Assert.Equal({"", "", ""}, {File.ReadAllText("Ani.txt"), File.ReadAllText("Aniskor.txt"), File.ReadAllText("Anipuzzleskor.txt")})
         Assert.Equal("Ani", File.ReadAllText("CurrentPlayer.txt"))
         Assert.NotNull(ShownScreen("form_level"))
         Assert.Equal(1, MessageBoxes)
