@@ -120,10 +120,10 @@ Public Class cJigsaw
         Dim id1, id2 As Integer
         Dim tmp As Piece
 
-        ' Random.Next excludes its upper bound, so slot totalCells is never picked here.
+        ' Random.Next excludes its upper bound, so totalCells + 1 lets every slot be picked.
         For i = 1 To totalCells  'a very quick indexes randomizer
-            id1 = rnd.Next(1, totalCells)
-            id2 = rnd.Next(1, totalCells)
+            id1 = rnd.Next(1, totalCells + 1)
+            id2 = rnd.Next(1, totalCells + 1)
 
             ' Id and pos always move together while each bitmap stays in its slot, so a slot's id
             ' names the home cell its bitmap now sits on.

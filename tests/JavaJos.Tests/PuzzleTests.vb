@@ -75,4 +75,20 @@ Public Class PuzzleTests
             Assert.Equal("1 2 3 4", String.Join(" ", Board(js).Split(" "c).OrderBy(Function(id) id)))
         Next
     End Sub
+
+    <Fact>
+    Public Sub ShuffleCanMoveTheLastPiece()
+        Dim picture As New PictureBox With {.Size = New Size(200, 200)}
+        Dim js As New JavaJos.cJigsaw(picture)
+        js.loadImage(Path.Combine(Application.StartupPath, "aksara", "1.jpg"))
+
+        ' Random is seeded from the clock, so each fresh board is shuffled a few milliseconds after the last.
+        For board_ = 1 To 200
+            js.generateJigSaw()
+            js.shuffle()
+            If Board(js).Split(" "c)(3) <> "4" Then Return
+            Threading.Thread.Sleep(3)
+        Next
+        Assert.Fail("The last cell kept its own piece in 200 shuffles.")
+    End Sub
 End Class
