@@ -19,6 +19,15 @@ Public Class PuzzleTests
             Enumerable.Range(1, 4).Where(Function(i) pieces(i).pos.Y * 2 + pieces(i).pos.X = cell))))
     End Function
 
+    ''' <summary>A sorted 2x2 board of aksara/1.jpg in a 200-pixel box.</summary>
+    Private Shared Function NewBoard() As JavaJos.cJigsaw
+        Dim js As New JavaJos.cJigsaw(New PictureBox With {.Size = New Size(200, 200)})
+        js.Dimension = 2
+        js.loadImage(Path.Combine(Application.StartupPath, "aksara", "1.jpg"))
+        js.generateJigSaw()
+        Return js
+    End Function
+
     Private Shared Sub Drag(ByVal picture As PictureBox, ByVal js As JavaJos.cJigsaw, ByVal from As Point, ByVal target As Point)
         For Each step_ In {Tuple.Create("OnMouseDown", from), Tuple.Create("OnMouseUp", target)}
             Dim e As New MouseEventArgs(MouseButtons.Left, 1, step_.Item2.X * js.pieceSizeW + 5, step_.Item2.Y * js.pieceSizeH + 5, 0)
@@ -54,11 +63,7 @@ Public Class PuzzleTests
 
     <Fact>
     Public Sub BoardStartsSortedSwapsCellsIgnoresCellsOffItAndShufflesEachPieceOnce()
-        Dim picture As New PictureBox With {.Size = New Size(200, 200)}
-        Dim js As New JavaJos.cJigsaw(picture)
-        js.Dimension = 2
-        js.loadImage(Path.Combine(Application.StartupPath, "aksara", "1.jpg"))
-        js.generateJigSaw()
+        Dim js = NewBoard()
         Assert.Equal("1 2 3 4", Board(js))
         Assert.True(js.isImgSorted())
 
@@ -78,13 +83,9 @@ Public Class PuzzleTests
 
     <Fact>
     Public Sub ShuffleCanMoveTheLastPiece()
-        Dim picture As New PictureBox With {.Size = New Size(200, 200)}
-        Dim js As New JavaJos.cJigsaw(picture)
-        js.loadImage(Path.Combine(Application.StartupPath, "aksara", "1.jpg"))
-
         ' Random is seeded from the clock, so each fresh board is shuffled a few milliseconds after the last.
         For board_ = 1 To 200
-            js.generateJigSaw()
+            Dim js = NewBoard()
             js.shuffle()
             If Board(js).Split(" "c)(3) <> "4" Then Return
             Threading.Thread.Sleep(3)
