@@ -38,12 +38,15 @@ Public Class formreport
         ' For player p this reads p.txt, pskor.txt and ppuzzleskor.txt; any missing file throws.
         Sr = New StreamReader(xCurrentPlayer + ".txt")
         lblBelajar.Text = Sr.ReadToEnd
+        Sr.Close()
 
         Sr3 = New StreamReader(xCurrentPlayer + "skor.txt")
         lblTes.Text = Sr3.ReadToEnd
+        Sr3.Close()
 
         Sr4 = New StreamReader(xCurrentPlayer + "puzzleskor.txt")
         lblPuzzle.Text = Sr4.ReadToEnd
+        Sr4.Close()
 
     End Sub
 
