@@ -41,6 +41,7 @@ Public Class form_puzzle
         ' DrawImage takes the destination rectangle first, so srcR (the origin of bmp_piece) is
         ' the target and dstR is the grid cell read from picBack.Image.
         g.DrawImage(picBack.Image, srcR, dstR, GraphicsUnit.Pixel)
+        g.Dispose()
         picPiece.Image = bmp_piece
     End Sub
 
@@ -79,8 +80,8 @@ Public Class form_puzzle
 
     Private Sub picBack_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles picBack.MouseMove
         If e.Button = Windows.Forms.MouseButtons.Left And pieceSel Then
-            picPiece.Left = e.X
-            picPiece.Top = e.Y
+            picPiece.Left = picBack.Left + e.X
+            picPiece.Top = picBack.Top + e.Y
         End If
     End Sub
 

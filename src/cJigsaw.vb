@@ -54,6 +54,8 @@ Public Class cJigsaw
         img = New Bitmap(picBack.Width, picBack.Height)
         g = Graphics.FromImage(img)
         g.DrawImage(temp, 0, 0, picBack.Width, picBack.Height) 'rescale original image
+        g.Dispose()
+        temp.Dispose()
         ' Sizes depend on parts, so Dimension must be set first. Example: a 300-pixel-wide box
         ' with parts 3 gives 100-pixel pieces.
         pieceSizeW = picBack.Width / parts  'calculate the piece dimensions
@@ -84,6 +86,7 @@ Public Class cJigsaw
         rposd = New Rectangle(0, 0, pieceSizeW, pieceSizeH)
 
         g.DrawImage(img, rposd, rposr, GraphicsUnit.Pixel)
+        g.Dispose()
     End Sub
 
     Public Sub generateJigSaw()
@@ -111,6 +114,7 @@ Public Class cJigsaw
             g.DrawImage(pieces(i).bmp, rposr, rposd, GraphicsUnit.Pixel)
             rposr = New Rectangle
         Next
+        g.Dispose()
 
         picBack.Image = bmpr
     End Sub
@@ -212,6 +216,7 @@ Public Class cJigsaw
         r = New Rectangle(p, q, pieceSizeW, pieceSizeH)
 
         g.FillRectangle(Brushes.Green, r)
+        g.Dispose()
         picBack.Image = bmpr
     End Sub
 
