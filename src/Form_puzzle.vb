@@ -35,12 +35,10 @@ Public Class form_puzzle
         ' Cell to pixel offset: with 100-pixel pieces, cell 2 starts at pixel 200.
         Dim xp As Integer = x * js.pieceSizeW
         Dim yp As Integer = y * js.pieceSizeH
-        Dim dstR As Rectangle = New Rectangle(xp, yp, js.pieceSizeW, js.pieceSizeH)
-        Dim srcR As Rectangle = New Rectangle(0, 0, js.pieceSizeW, js.pieceSizeH)
+        Dim srcR As Rectangle = New Rectangle(xp, yp, js.pieceSizeW, js.pieceSizeH)
+        Dim dstR As Rectangle = New Rectangle(0, 0, js.pieceSizeW, js.pieceSizeH)
 
-        ' DrawImage takes the destination rectangle first, so srcR (the origin of bmp_piece) is
-        ' the target and dstR is the grid cell read from picBack.Image.
-        g.DrawImage(picBack.Image, srcR, dstR, GraphicsUnit.Pixel)
+        g.DrawImage(picBack.Image, dstR, srcR, GraphicsUnit.Pixel)
         g.Dispose()
         picPiece.Image = bmp_piece
     End Sub
