@@ -19,11 +19,11 @@ Public Class Form_newname
         If jumlah < 5 Then
             Dim s As String = TextBox1.Text + ".txt"
             ' A name is taken when its .txt file already exists.
-            Dim file = System.IO.File.Exists(s)
+            Dim fileExists = System.IO.File.Exists(s)
             ' The name becomes the player's file names beside the program, so it must be a plain one.
             If TextBox1.Text = "" Or TextBox1.Text <> IO.Path.GetFileName(TextBox1.Text) Then
                 MsgBox("Please type a name without / or \")
-            ElseIf file = True Then
+            ElseIf fileExists = True Then
                 MessageBox.Show("That name already exists! / Asmanipun sampun wonten ! ")
             Else
                 nama_baru.Player = TextBox1.Text

@@ -77,16 +77,16 @@ Public Class player
         xNamaTxt = xNama & ".txt"
         ' Each StreamWriter creates its file empty, or empties one that already exists, and is closed
         ' so that the player's lessons and scores can be written to it.
-        Dim damai As New IO.StreamWriter(xNamaTxt)
-        damai.Close()
+        Dim swNama As New IO.StreamWriter(xNamaTxt)
+        swNama.Close()
 
         xSkorTxt = xNama & "skor.txt"
-        Dim dame As New IO.StreamWriter(xSkorTxt)
-        dame.Close()
+        Dim swSkor As New IO.StreamWriter(xSkorTxt)
+        swSkor.Close()
 
         xSkorPuzzleTxt = xNama & "puzzleskor.txt"
-        Dim damen As New IO.StreamWriter(xSkorPuzzleTxt)
-        damen.Close()
+        Dim swSkorPuzzle As New IO.StreamWriter(xSkorPuzzleTxt)
+        swSkorPuzzle.Close()
 
     End Sub
     Sub nama()
