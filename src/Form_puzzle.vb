@@ -89,7 +89,7 @@ Public Class form_puzzle
 
         js.movePiece2(xd, yd, xo, yo)
 
-        Dim y As New player
+        Dim objPlayer As New player
 
         If js.isImgSorted = True Then
             score = score + 10
@@ -97,11 +97,11 @@ Public Class form_puzzle
             MsgBox("Good Job!!")
             newTry()
 
-            y.NilaiPuzzle = score
-            y.skorpuzzle()
+            objPlayer.NilaiPuzzle = score
+            objPlayer.skorpuzzle()
 
-            y.NilaiPuzzle = score
-            y.skorpuzzle()
+            objPlayer.NilaiPuzzle = score
+            objPlayer.skorpuzzle()
 
         End If
 

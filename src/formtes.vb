@@ -40,17 +40,17 @@ Public Class formtes
         Else
             Label1.Visible = True
         End If
-        Dim h As New player
+        Dim objPlayer As New player
         ' lblSkor.Text must stay whole-number text, or CInt throws.
-        h.Nilai = CInt(lblSkor.Text)
-        h.skor(CInt(lblSkor.Text))
+        objPlayer.Nilai = CInt(lblSkor.Text)
+        objPlayer.skor(CInt(lblSkor.Text))
     End Sub
 
     Private Sub PictureBox3_Click(sender As Object, e As EventArgs) Handles PictureBox3.Click
         form_intermediate.Show()
-        Dim h As New player
+        Dim objPlayer As New player
 
-        h.skor(CInt(lblSkor.Text))
+        objPlayer.skor(CInt(lblSkor.Text))
         Me.Close()
 
     End Sub
