@@ -87,7 +87,7 @@ Public Class form_puzzle
         xd = e.X \ js.pieceSizeW
         yd = e.Y \ js.pieceSizeH
 
-        js.movePiece2(xd, yd, xo, yo)
+        js.movePiece(xd, yd, xo, yo)
 
         Dim objPlayer As New player
 

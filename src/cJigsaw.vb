@@ -179,7 +179,7 @@ Public Class cJigsaw
     ''' Arguments are grid cells, not pixels. If either cell holds no piece, nothing changes and
     ''' nothing is repainted.
     ''' </summary>
-    Public Sub movePiece2(ByVal xi As Integer, ByVal yi As Integer, ByVal xf As Integer, ByVal yf As Integer)
+    Public Sub movePiece(ByVal xi As Integer, ByVal yi As Integer, ByVal xf As Integer, ByVal yf As Integer)
         Dim b As Integer
 
         For a As Integer = 1 To totalCells

@@ -67,12 +67,12 @@ Public Class PuzzleTests
         Assert.Equal("1 2 3 4", Board(js))
         Assert.True(js.isImgSorted())
 
-        js.movePiece2(1, 0, 0, 1)
+        js.movePiece(1, 0, 0, 1)
         Assert.Equal("1 3 2 4", Board(js))
         Assert.False(js.isImgSorted())
-        js.movePiece2(2, 0, 0, 0)
+        js.movePiece(2, 0, 0, 0)
         Assert.Equal("1 3 2 4", Board(js))
-        js.movePiece2(0, 1, 1, 0)
+        js.movePiece(0, 1, 1, 0)
         Assert.True(js.isImgSorted())
 
         For i = 1 To 20
